@@ -31,7 +31,7 @@ Public Class Decrypt
             End If
             Status.Show()
             Hide()
-            If chkCompressed.Checked = True Then
+            If chkPassword.Checked = True Then
                 Decode.Decoder(txtDecryptFile.Text, chkCompressed.Checked, chkDebug.Checked, txtPassword.Text)
             Else
                 Decode.Decoder(txtDecryptFile.Text, chkCompressed.Checked, chkDebug.Checked, "")
