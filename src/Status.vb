@@ -14,7 +14,8 @@ Public Class Status
         Dim objWriter As System.IO.StreamWriter = Nothing
 
         SaveFileDialog1.Filter = "Text Document (*.txt) | *.txt"
-        SaveFileDialog1.ShowDialog()
+        ' A cancelled dialog leaves no file to write.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         'Try writing to the file

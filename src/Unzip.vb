@@ -22,7 +22,13 @@ Public Class Unzip
             ' Rewind so the gzip stream starts reading at the header.
             ms.Position = 0
             ReDim byteDecompressed(intSize - 1)
-            unzipStream.Read(byteDecompressed, 0, intSize)
+            ' Read may return fewer bytes than asked, so read on until the array is full.
+            Dim intRead As Int32 = 0
+            Do While intRead < intSize
+                Dim bytesRead As Integer = unzipStream.Read(byteDecompressed, intRead, intSize - intRead)
+                If bytesRead = 0 Then Exit Do
+                intRead += bytesRead
+            Loop
 
             unzipStream.Dispose()
             ms.Dispose()

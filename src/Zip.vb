@@ -37,6 +37,7 @@ Public Class Zip
         ReDim compressed(message.Length)
         BytesRead = message.Read(compressed, 0, compressed.Length)
         compressStream = New GZipStream(compressedStream, CompressionMode.Compress, True)
+        compressStream.Write(compressed, 0, BytesRead)
 
         If Not message Is Nothing Then
             message.Close()
@@ -50,7 +51,8 @@ Public Class Zip
         If Not compressedStream Is Nothing Then
             compressedStream.Close()
         End If
-        CompressData = compressedStream
+        ' ToArray still works on the closed stream; the caller gets an open copy to read from.
+        CompressData = New MemoryStream(compressedStream.ToArray())
     End Function
 
 End Class

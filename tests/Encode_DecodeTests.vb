@@ -44,6 +44,34 @@ Public Class Encode_DecodeTests
     End Sub
 
     <Fact>
+    Public Sub DecryptPassesThePasswordWhenCompressIsUnticked()
+        Dim objCodec As New Encode_Decode
+        Dim objDocument As Object = OpenDocument(2000)
+        objCodec.HideData(objDocument, objCodec.PackData(byteFile, False, "secret"))
+        Dim strSaved As String = Path.GetTempFileName()
+        objDocument.SaveAs(strSaved)
+
+        Dim objForm As New Decrypt
+        objForm.Show()
+        objForm.Controls("txtDecryptFile").Text = strSaved
+        CType(objForm.Controls("chkPassword"), CheckBox).Checked = True
+        objForm.Controls("txtPassword").Text = "wrong"
+        ' Were the password dropped, the data would pass as it is and the save dialog would open:
+        ' the timer shuts it so that the test fails and does not wait.
+        Dim objTimer As New Timer With {.Interval = 3000, .Enabled = True}
+        AddHandler objTimer.Tick, Sub() Application.OpenForms(Application.OpenForms.Count - 1).Close()
+        CType(objForm.Controls("btnDecrypt"), Button).PerformClick()
+        objTimer.Dispose()
+        Assert.Equal("Wrong password or settings", Application.OpenForms.OfType(Of Status)().Single().Controls("lblStatus").Text)
+    End Sub
+
+    <Fact>
+    Public Sub CompressDataGivesBackWhatDecompressDataReads()
+        Dim byteBack() As Byte = New Unzip().DecompressData(New Zip().CompressData(byteFile), byteFile.Length)
+        Assert.Equal(byteFile, byteBack.Take(byteFile.Length).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub DocumentTooShortIsRefusedAndLeftAsItWas()
         Dim objCodec As New Encode_Decode
         Dim byteSix() As Byte = {1, 2, 3, 4, 5, 6}
