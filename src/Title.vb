@@ -23,7 +23,7 @@ Public Class Title
     ''' <summary>
     ''' End stops the whole program, including the hidden menu and any open screens.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         End
     End Sub
 End Class
