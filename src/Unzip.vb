@@ -46,13 +46,13 @@ Public Class Unzip
         Dim unzipStream As GZipStream
         Dim byteDecompressed() As Byte
         unzipStream = New GZipStream(compressedStream, CompressionMode.Decompress)
-        Dim bytesRead1 As Integer
+        Dim bytesRead As Integer
 
 
         ' ReDim takes an upper bound, so this gives buffLength + 101 bytes; for buffLength 500,
         ' 601 bytes.
         ReDim byteDecompressed(buffLength + 100)
-        bytesRead1 = ReadAllBytesFromStream(unzipStream, byteDecompressed)
+        bytesRead = ReadAllBytesFromStream(unzipStream, byteDecompressed)
 
         Return byteDecompressed
     End Function
