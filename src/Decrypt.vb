@@ -18,7 +18,7 @@ Public Class Decrypt
 
     Private Sub btnDecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecrypt.Click
         Dim Decode As New Encode_Decode
-        If txtDecryptFile.Text = "" Or txtDecryptFile.Text = "" Then
+        If txtDecryptFile.Text = "" Then
             MsgBox("Please Enter A Word File and File To Hide")
         ElseIf chkPassword.Checked = True And txtPassword.Text = "" Then
             MsgBox("Please Enter A Word File and File To Hide")
